@@ -48,13 +48,22 @@ Public Class Form1
 #Region "Clicks"
     Private Sub lnkKn_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkKn.LinkClicked
         e.Link.LinkData = "http://www.korevnetwork.com"
-        ' The URL is opened through the shell, so it goes to the default browser.
-        System.Diagnostics.Process.Start(New System.Diagnostics.ProcessStartInfo(e.Link.LinkData.ToString))
+        sbObrirUrl(e.Link.LinkData.ToString)
     End Sub
 
     Private Sub lnkLlistat_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkLlistat.LinkClicked
         e.Link.LinkData = "http://www.korevnetwork.com/faq/framework.aspx"
-        System.Diagnostics.Process.Start(New System.Diagnostics.ProcessStartInfo(e.Link.LinkData.ToString))
+        sbObrirUrl(e.Link.LinkData.ToString)
+    End Sub
+
+    Private Sub sbObrirUrl(ByVal varUrl As String)
+        Try
+            ' The URL is opened through the shell, so it goes to the default browser.
+            System.Diagnostics.Process.Start(New System.Diagnostics.ProcessStartInfo(varUrl))
+        Catch ex As System.ComponentModel.Win32Exception
+            ' Mono on Linux reports failure here even where xdg-open exists; hand the address to it.
+            System.Diagnostics.Process.Start("xdg-open", varUrl)
+        End Try
     End Sub
 
 #End Region

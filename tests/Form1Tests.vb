@@ -28,4 +28,26 @@ Public Class Form1Tests
             Next
         End Using
     End Sub
+
+    <Fact>
+    Public Sub LinksOpenTheirAddressesInTheDefaultBrowser()
+        ' stubs/xdg-open, first on PATH, records each address it is asked to open in XDG_OPEN_LOG.
+        Dim varLog As String = IO.Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("XDG_OPEN_LOG", varLog)
+        Using varForm As New cyviDor.Form1()
+            varForm.Show()
+            For Each varCase In New String()() {
+                    New String() {"lnkKn", "http://www.korevnetwork.com"},
+                    New String() {"lnkLlistat", "http://www.korevnetwork.com/faq/framework.aspx"}}
+                IO.File.WriteAllText(varLog, "")
+                Dim varLink As LinkLabel = CType(varForm.Controls(varCase(0)), LinkLabel)
+                sbRaise(varLink, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(varLink.Links(0)))
+                Dim varWait As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
+                While IO.File.ReadAllText(varLog) = "" AndAlso varWait.ElapsedMilliseconds < 10000
+                    Threading.Thread.Sleep(50)
+                End While
+                Assert.Equal(varCase(1) & vbLf, IO.File.ReadAllText(varLog))
+            Next
+        End Using
+    End Sub
 End Class
