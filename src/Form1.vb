@@ -69,10 +69,9 @@ Public Class Form1
 #End Region
 
     Private Sub lblLangClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblLangEn.Click, lblLangCat.Click, lblLangEs.Click
-        Dim varIdioma As String = CStr(CType(sender, System.Windows.Forms.Label).Tag)
         ' Tag values "0", "1" and "2" come from the designer and match the cases in
         ' sbIdiomaAplicar. A non-numeric Tag throws InvalidCastException here.
-        varLang = CType(varIdioma, Integer)
+        varLang = CInt(CType(sender, System.Windows.Forms.Label).Tag)
         sbIdiomaAplicar()
     End Sub
 
